@@ -20,7 +20,7 @@
 enum { DISPLAY, CURSOR, PISCANTE, INCREMENTA_CURSOR_MODE, INCREMENTA_MENSAGEM_MODE, TEC_EXTERNO_MODE,
        LCMB_MODE, VARREDURA_MODE, CHAVE_OPERADOR_MODE, ECO_NORMAL_MODE, ECO_SENHA_MODE, MODES };
 
-static const char *mode_name[MODES] = { "display", "cursor", "piscante", "incrementa_cursor",
+static const char *mode_name[MODES] = { "c_display", "c_cursor", "piscante", "incrementa_cursor",
     "incrementa_mensagem", "tec_externo", "lcmb", "varredura", "chave_operador", "eco_normal",
     "eco_senha" };
 

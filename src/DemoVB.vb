@@ -128,8 +128,7 @@ Friend Class DemoVB
 	Private Sub Command12_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command12.Click
 		Dim Index As Short = Command12.GetIndex(eventSender)
 		' Setting Checked on a button that is not yet checked raises CheckedChanged, which sends
-		' that option's command again after Inicializa. Buttons already checked send nothing. The
-		' echo group is left as it is.
+		' that option's command again after Inicializa. Buttons already checked send nothing.
 		Call FTLIB.Inicializa()
 		P_Desliga(0).Checked = True
 		Pisca(1).Checked = True
@@ -140,6 +139,7 @@ Friend Class DemoVB
 		L_Liga(2).Checked = True
 		V_Liga(4).Checked = True
 		E_Desliga(3).Checked = True
+		EDesliga(1).Checked = True
 	End Sub
 	
 	Private Sub Command13_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command13.Click
@@ -149,8 +149,9 @@ Friend Class DemoVB
         ' lowercase letters, 6 symbols), as the button caption says. The display is switched off
         ' while it is written.
         Dim temp1 As Object = FTLIB.DISP(0, 0, "0123456789:;<=>?@ABCDEFGHIJKLMNOPQRSTUVWXYZ[]^_%abcdefghijklmnopqrstuvwxyz{|}~$#")
-		' The display ends up switched on whatever the Display option group shows.
+		' The display ends up switched on, and the Display option group shows it.
 		Call FTLIB.C_DISPLAY(1)
+		D_Liga(1).Checked = True
 	End Sub
 	
 	Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command2.Click
@@ -185,7 +186,7 @@ Friend Class DemoVB
 		Call FTLIB.CLD()
 		' The text is 20 characters, the same as the highest column the GOTOLC buttons use. The
 		' display is cleared first so that nothing is left beside it.
-		temp = FTLIB.DISP_CENTER(1, "ABCDEFGHIJKLMNOPRQST")
+		temp = FTLIB.DISP_CENTER(1, "ABCDEFGHIJKLMNOPQRST")
 	End Sub
 	
 	Private Sub Command8_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command8.Click

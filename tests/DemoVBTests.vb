@@ -84,7 +84,7 @@ Public Class DemoVBTests
 		Press(Form.EscreveUm)
 		Dim Lines As String() = Press(Form._Command7_1)
 		Assert.Equal("CLD() " & Shows("", "") & " cursor=1,1", Lines(0))
-		Assert.Equal("DISP_CENTER(1, ""ABCDEFGHIJKLMNOPRQST"") " & Shows("ABCDEFGHIJKLMNOPRQST", "") & " cursor=1,21", Lines(1))
+		Assert.Equal("DISP_CENTER(1, ""ABCDEFGHIJKLMNOPQRST"") " & Shows("ABCDEFGHIJKLMNOPQRST", "") & " cursor=1,21", Lines(1))
 		Assert.Equal(2, Lines.Length)
 	End Sub
 
@@ -106,8 +106,8 @@ Public Class DemoVBTests
 		Form._D_Desliga_1.Checked = True
 		Form.EcoSenha.Checked = True
 		Dim Lines As String() = Press(Form._Command12_2)
-		Assert.Equal({"RESET()", "TEC_EXTERNO(0)", "CURSOR_PISCANTE()", "C_DISPLAY(1)"}, Lines.Select(Function(Line) Line.Split(" "c)(0)))
-		Assert.True(Form._P_Desliga_0.Checked And Form._Pisca_1.Checked And Form._D_Liga_1.Checked And Form.EcoSenha.Checked)
+		Assert.Equal({"RESET()", "TEC_EXTERNO(0)", "CURSOR_PISCANTE()", "C_DISPLAY(1)", "ECO_NORMAL(0)", "ECO_SENHA(0)"}, Lines.Select(Function(Line) Line.Split(" "c)(0)))
+		Assert.True(Form._P_Desliga_0.Checked And Form._Pisca_1.Checked And Form._D_Liga_1.Checked And Form._EDesliga_1.Checked)
 	End Sub
 
 	<Fact> Public Sub Escreve80CaracteresWritesBothLinesWhileTheDisplayIsOff()
@@ -116,6 +116,10 @@ Public Class DemoVBTests
 		Assert.StartsWith("C_DISPLAY(0) ", Lines(0))
 		Assert.Equal("DISP(0, 0, ""0123456789:;<=>?@ABCDEFGHIJKLMNOPQRSTUVWXYZ[]^_%abcdefghijklmnopqrstuvwxyz{|}~$#"") " & Shows("", "") & " cursor=1,1", Lines(1))
 		Assert.Equal("C_DISPLAY(1) " & Shows("0123456789:;<=>?@ABC", "XYZ[]^_%abcdefghijkl") & " cursor=1,1 c_display=1", Lines(2))
+		' Chosen off, the display is still switched on, and the Display group shows it.
+		Form._D_Desliga_1.Checked = True
+		Assert.Equal("C_DISPLAY(1)", Press(Form._Command13_2).Last().Split(" "c)(0))
+		Assert.True(Form._D_Liga_1.Checked)
 	End Sub
 
 	<Fact> Public Sub CaracterEspecialStoresTwoPatternsAndShowsThem()

@@ -13,7 +13,6 @@ Friend Class DemoVB
 	End Sub
 	
 	Private Sub Command14_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command14.Click
-		Dim Index As Short = Command14.GetIndex(eventSender)
 		Dim LineImage(7) As Integer
 		Dim temp As Integer
 		
@@ -85,7 +84,6 @@ Friend Class DemoVB
 	
 	Private Sub EDesliga_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EDesliga.CheckedChanged
 		If eventSender.Checked Then
-			Dim Index As Short = EDesliga.GetIndex(eventSender)
 			' Both echo modes are switched off, since either of them may have been on.
 			Call FTLIB.ECO_NORMAL(0)
 			Call FTLIB.ECO_SENHA(0)
@@ -110,23 +108,19 @@ Friend Class DemoVB
 	End Sub
 	
 	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
-		Dim Index As Short = Command1.GetIndex(eventSender)
 		Call FTLIB.CLD()
 	End Sub
 	
 	Private Sub Command10_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command10.Click
-		Dim Index As Short = Command10.GetIndex(eventSender)
         ' Lines and columns count from 1, as the button captions show.
         Dim ret As Integer = FTLIB.GOTOLC(2, 1)
 	End Sub
 	
 	Private Sub Command11_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command11.Click
-		Dim Index As Short = Command11.GetIndex(eventSender)
         Dim ret As Integer = FTLIB.GOTOLC(2, 20)
 	End Sub
 	
 	Private Sub Command12_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command12.Click
-		Dim Index As Short = Command12.GetIndex(eventSender)
 		' Setting Checked on a button that is not yet checked raises CheckedChanged, which sends
 		' that option's command again after Inicializa. Buttons already checked send nothing.
 		Call FTLIB.Inicializa()
@@ -143,7 +137,6 @@ Friend Class DemoVB
 	End Sub
 	
 	Private Sub Command13_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command13.Click
-		Dim Index As Short = Command13.GetIndex(eventSender)
 		Call FTLIB.C_DISPLAY(0)
         ' The string is 80 characters long (10 digits, 7 symbols, 26 capitals, 5 symbols, 26
         ' lowercase letters, 6 symbols), as the button caption says. The display is switched off
@@ -155,32 +148,26 @@ Friend Class DemoVB
 	End Sub
 	
 	Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command2.Click
-		Dim Index As Short = Command2.GetIndex(eventSender)
 		Call FTLIB.CURSOR_INICIO()
 	End Sub
 	
 	Private Sub Command3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command3.Click
-		Dim Index As Short = Command3.GetIndex(eventSender)
 		Call FTLIB.CURSOR_DIREITA()
 	End Sub
 	
 	Private Sub Command4_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command4.Click
-		Dim Index As Short = Command4.GetIndex(eventSender)
 		Call FTLIB.CURSOR_ESQUERDA()
 	End Sub
 	
 	Private Sub Command5_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command5.Click
-		Dim Index As Short = Command5.GetIndex(eventSender)
 		Call FTLIB.MENSAGEM_DIREITA()
 	End Sub
 	
 	Private Sub Command6_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command6.Click
-		Dim Index As Short = Command6.GetIndex(eventSender)
 		Call FTLIB.MENSAGEM_ESQUERDA()
 	End Sub
 	
 	Private Sub Command7_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command7.Click
-        Dim Index As Short = Command7.GetIndex(eventSender)
 		Dim temp As Integer
 		
 		Call FTLIB.CLD()
@@ -190,81 +177,69 @@ Friend Class DemoVB
 	End Sub
 	
 	Private Sub Command8_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command8.Click
-		Dim Index As Short = Command8.GetIndex(eventSender)
         Dim ret As Integer = FTLIB.GOTOLC(1, 1)
 	End Sub
 	
 	Private Sub Command9_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command9.Click
-		Dim Index As Short = Command9.GetIndex(eventSender)
         Dim ret As Integer = FTLIB.GOTOLC(1, 20)
 	End Sub
 	
 	Private Sub D_Desliga_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles D_Desliga.CheckedChanged
 		If eventSender.Checked Then
-			Dim Index As Short = D_Desliga.GetIndex(eventSender)
 			Call FTLIB.C_DISPLAY(0)
 		End If
 	End Sub
 	
 	Private Sub D_Liga_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles D_Liga.CheckedChanged
 		If eventSender.Checked Then
-			Dim Index As Short = D_Liga.GetIndex(eventSender)
 			Call FTLIB.C_DISPLAY(1)
 		End If
 	End Sub
 	
 	Private Sub Decrementa_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Decrementa.CheckedChanged
 		If eventSender.Checked Then
-			Dim Index As Short = Decrementa.GetIndex(eventSender)
 			Call FTLIB.DECREMENTA_CURSOR()
 		End If
 	End Sub
 	
 	Private Sub Desliga_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Desliga.CheckedChanged
 		If eventSender.Checked Then
-			Dim Index As Short = Desliga.GetIndex(eventSender)
 			Call FTLIB.C_CURSOR(0)
 		End If
 	End Sub
 	
 	Private Sub E_Desliga_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles E_Desliga.CheckedChanged
 		If eventSender.Checked Then
-			Dim Index As Short = E_Desliga.GetIndex(eventSender)
 			Call FTLIB.CHAVE_OPERADOR(0)
 		End If
 	End Sub
 	
 	Private Sub E_Liga_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles E_Liga.CheckedChanged
 		If eventSender.Checked Then
-			Dim Index As Short = E_Liga.GetIndex(eventSender)
 			Call FTLIB.CHAVE_OPERADOR(1)
 		End If
 	End Sub
 	
 	Private Sub Incrementa_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Incrementa.CheckedChanged
 		If eventSender.Checked Then
-			Dim Index As Short = Incrementa.GetIndex(eventSender)
 			Call FTLIB.INCREMENTA_CURSOR()
 		End If
 	End Sub
 	
 	Private Sub L_Desliga_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles L_Desliga.CheckedChanged
 		If eventSender.Checked Then
-			Dim Index As Short = L_Desliga.GetIndex(eventSender)
 			Call FTLIB.LCMB(0)
 		End If
 	End Sub
 	
 	Private Sub L_Liga_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles L_Liga.CheckedChanged
 		If eventSender.Checked Then
-			Dim Index As Short = L_Liga.GetIndex(eventSender)
 			Call FTLIB.LCMB(1)
 		End If
 	End Sub
 	
 	Private Sub Liga_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Liga.CheckedChanged
 		If eventSender.Checked Then
-			Dim Index As Short = Liga.GetIndex(eventSender)
 			Call FTLIB.C_CURSOR(1)
 		End If
 	End Sub
@@ -283,42 +258,36 @@ Friend Class DemoVB
 	
 	Private Sub NaoPisca_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles NaoPisca.CheckedChanged
 		If eventSender.Checked Then
-			Dim Index As Short = NaoPisca.GetIndex(eventSender)
 			Call FTLIB.CURSOR_ESTATICO()
 		End If
 	End Sub
 	
 	Private Sub P_Desliga_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles P_Desliga.CheckedChanged
 		If eventSender.Checked Then
-			Dim Index As Short = P_Desliga.GetIndex(eventSender)
 			Call FTLIB.TEC_EXTERNO(0)
 		End If
 	End Sub
 	
 	Private Sub P_Liga_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles P_Liga.CheckedChanged
 		If eventSender.Checked Then
-			Dim Index As Short = P_Liga.GetIndex(eventSender)
 			Call FTLIB.TEC_EXTERNO(1)
 		End If
 	End Sub
 	
 	Private Sub Pisca_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Pisca.CheckedChanged
 		If eventSender.Checked Then
-			Dim Index As Short = Pisca.GetIndex(eventSender)
 			Call FTLIB.CURSOR_PISCANTE()
 		End If
 	End Sub
 	
 	Private Sub V_Desliga_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles V_Desliga.CheckedChanged
 		If eventSender.Checked Then
-			Dim Index As Short = V_Desliga.GetIndex(eventSender)
 			Call FTLIB.VARREDURA(0)
 		End If
 	End Sub
 	
 	Private Sub V_Liga_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles V_Liga.CheckedChanged
 		If eventSender.Checked Then
-			Dim Index As Short = V_Liga.GetIndex(eventSender)
 			Call FTLIB.VARREDURA(1)
 		End If
 	End Sub

@@ -29,13 +29,6 @@ Namespace Global.Microsoft.VisualBasic.Compatibility.VB6
 			HookUpEvents(Control)
 		End Sub
 
-		Public Function GetIndex(ByVal Control As T) As Short
-			For Each Pair As KeyValuePair(Of Short, T) In Controls
-				If Pair.Value Is Control Then Return Pair.Key
-			Next
-			Return -1
-		End Function
-
 		Protected Overridable Sub HookUpEvents(ByVal Control As T)
 		End Sub
 

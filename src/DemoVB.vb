@@ -14,7 +14,6 @@ Friend Class DemoVB
 	
 	Private Sub Command14_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command14.Click
 		Dim LineImage(7) As Integer
-		Dim temp As Integer
 		
 		' comando para criar caracter especial a bordo
 		LineImage(0) = 0 'BINARY 000000000
@@ -29,7 +28,7 @@ Friend Class DemoVB
 		
 		' SETA_CARACTER_ESPECIAL receives LineImage(0), the first of the eight row entries, and
 		' stores that pattern in slot 1. The same array is then refilled for slot 2.
-		temp = FTLIB.SETA_CARACTER_ESPECIAL(1, LineImage(0))
+		Call FTLIB.SETA_CARACTER_ESPECIAL(1, LineImage(0))
 		
 		' Every one of the eight rows is written again here, so no row of the slot 1 pattern
 		' carries over into slot 2.
@@ -42,13 +41,13 @@ Friend Class DemoVB
 		LineImage(6) = 0 'BINARY 000000000
 		LineImage(7) = 0 'BINARY 000000000
 		
-		temp = FTLIB.SETA_CARACTER_ESPECIAL(2, LineImage(0))
+		Call FTLIB.SETA_CARACTER_ESPECIAL(2, LineImage(0))
 		
 		' Both patterns are stored before the display is cleared. The codes 1 and 2 written below
 		' must match the slot numbers given above.
 		Call FTLIB.CLD()
-		temp = FTLIB.DISP_CHAR(0, 0, 1)
-		temp = FTLIB.DISP_CHAR(0, 0, 2)
+		Call FTLIB.DISP_CHAR(0, 0, 1)
+		Call FTLIB.DISP_CHAR(0, 0, 2)
 	End Sub
 	
 	''' <summary>
@@ -104,7 +103,7 @@ Friend Class DemoVB
 	Private Sub EscreveUm_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles EscreveUm.Click
         ' Writes the code of "A" through the same DISP_CHAR form that Command14_Click uses for the
         ' stored patterns.
-        Dim ret As Integer = FTLIB.DISP_CHAR(0, 0, AscB("A"c))
+        Call FTLIB.DISP_CHAR(0, 0, AscB("A"c))
 	End Sub
 	
 	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
@@ -113,11 +112,11 @@ Friend Class DemoVB
 	
 	Private Sub Command10_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command10.Click
         ' Lines and columns count from 1, as the button captions show.
-        Dim ret As Integer = FTLIB.GOTOLC(2, 1)
+        Call FTLIB.GOTOLC(2, 1)
 	End Sub
 	
 	Private Sub Command11_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command11.Click
-        Dim ret As Integer = FTLIB.GOTOLC(2, 20)
+        Call FTLIB.GOTOLC(2, 20)
 	End Sub
 	
 	Private Sub Command12_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command12.Click
@@ -141,7 +140,7 @@ Friend Class DemoVB
         ' The string is 80 characters long (10 digits, 7 symbols, 26 capitals, 5 symbols, 26
         ' lowercase letters, 6 symbols), as the button caption says. The display is switched off
         ' while it is written.
-        Dim temp1 As Object = FTLIB.DISP(0, 0, "0123456789:;<=>?@ABCDEFGHIJKLMNOPQRSTUVWXYZ[]^_%abcdefghijklmnopqrstuvwxyz{|}~$#")
+        Call FTLIB.DISP(0, 0, "0123456789:;<=>?@ABCDEFGHIJKLMNOPQRSTUVWXYZ[]^_%abcdefghijklmnopqrstuvwxyz{|}~$#")
 		' The display ends up switched on, and the Display option group shows it.
 		Call FTLIB.C_DISPLAY(1)
 		D_Liga(1).Checked = True
@@ -168,20 +167,18 @@ Friend Class DemoVB
 	End Sub
 	
 	Private Sub Command7_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command7.Click
-		Dim temp As Integer
-		
 		Call FTLIB.CLD()
 		' The text is 20 characters, the same as the highest column the GOTOLC buttons use. The
 		' display is cleared first so that nothing is left beside it.
-		temp = FTLIB.DISP_CENTER(1, "ABCDEFGHIJKLMNOPQRST")
+		Call FTLIB.DISP_CENTER(1, "ABCDEFGHIJKLMNOPQRST")
 	End Sub
 	
 	Private Sub Command8_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command8.Click
-        Dim ret As Integer = FTLIB.GOTOLC(1, 1)
+        Call FTLIB.GOTOLC(1, 1)
 	End Sub
 	
 	Private Sub Command9_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command9.Click
-        Dim ret As Integer = FTLIB.GOTOLC(1, 20)
+        Call FTLIB.GOTOLC(1, 20)
 	End Sub
 	
 	Private Sub D_Desliga_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles D_Desliga.CheckedChanged
